@@ -18,11 +18,13 @@ Public Class SerializationTests
         End Try
     End Sub
 
-    <Theory>
-    <InlineData(GetType(RFIDdatabaseDataSet), SchemaSerializationMode.IncludeSchema)>
-    <InlineData(GetType(RFIDdatabaseDataSet), SchemaSerializationMode.ExcludeSchema)>
-    <InlineData(GetType(RFIDdatabaseDataSet1), SchemaSerializationMode.IncludeSchema)>
-    <InlineData(GetType(RFIDdatabaseDataSet1), SchemaSerializationMode.ExcludeSchema)>
+    Public Shared ReadOnly TypesAndModes As Object()() = {
+        New Object() {GetType(RFIDdatabaseDataSet), SchemaSerializationMode.IncludeSchema},
+        New Object() {GetType(RFIDdatabaseDataSet), SchemaSerializationMode.ExcludeSchema},
+        New Object() {GetType(RFIDdatabaseDataSet1), SchemaSerializationMode.IncludeSchema},
+        New Object() {GetType(RFIDdatabaseDataSet1), SchemaSerializationMode.ExcludeSchema}}
+
+    <Theory, MemberData(NameOf(TypesAndModes))>
     Public Sub PassesThroughXmlSerializer(dataSetType As Type, mode As SchemaSerializationMode)
         Dim ds = NewRoster(dataSetType)
         ds.SchemaSerializationMode = mode
@@ -35,11 +37,7 @@ Public Class SerializationTests
         Assert.Equal(RosterText, Describe(copy.StudentInfo))
     End Sub
 
-    <Theory>
-    <InlineData(GetType(RFIDdatabaseDataSet), SchemaSerializationMode.IncludeSchema)>
-    <InlineData(GetType(RFIDdatabaseDataSet), SchemaSerializationMode.ExcludeSchema)>
-    <InlineData(GetType(RFIDdatabaseDataSet1), SchemaSerializationMode.IncludeSchema)>
-    <InlineData(GetType(RFIDdatabaseDataSet1), SchemaSerializationMode.ExcludeSchema)>
+    <Theory, MemberData(NameOf(TypesAndModes))>
     Public Sub PassesThroughBinaryFormatter(dataSetType As Type, mode As SchemaSerializationMode)
         Dim ds = NewRoster(dataSetType)
         ds.SchemaSerializationMode = mode
