@@ -33,7 +33,7 @@ Public Class SchemaTests
     End Sub
 
     <Theory, InlineData(GetType(RFIDdatabaseDataSet)), InlineData(GetType(RFIDdatabaseDataSet1))>
-    Public Sub ExportsTheSchemaOnceWhenAskedTwice(dataSetType As Type)
+    Public Sub ExportsTheSchemaOnceWhenAskedTwiceAndBesideAnotherOfTheSameNamespace(dataSetType As Type)
         Dim ns = Activator.CreateInstance(dataSetType).Namespace
         Dim tableType = dataSetType.GetNestedType("StudentInfoDataTable")
         Dim xs As New XmlSchemaSet()
@@ -44,17 +44,11 @@ Public Class SchemaTests
 
         Assert.Equal(1, xs.Schemas(ns).Count)
         Assert.Equal(ns, CType(CType(type.Particle, XmlSchemaSequence).Items(0), XmlSchemaAny).Namespace)
-    End Sub
 
-    <Theory, InlineData(GetType(RFIDdatabaseDataSet)), InlineData(GetType(RFIDdatabaseDataSet1))>
-    Public Sub ExportsTheSchemaBesideAnotherOfTheSameNamespace(dataSetType As Type)
-        Dim ns = Activator.CreateInstance(dataSetType).Namespace
-        Dim tableType = dataSetType.GetNestedType("StudentInfoDataTable")
-        Dim xs As New XmlSchemaSet()
-        xs.Add(New XmlSchema With {.TargetNamespace = ns})
+        Dim withAnother As New XmlSchemaSet()
+        withAnother.Add(New XmlSchema With {.TargetNamespace = ns})
+        tableType.GetMethod("GetTypedTableSchema").Invoke(Nothing, {withAnother})
 
-        tableType.GetMethod("GetTypedTableSchema").Invoke(Nothing, {xs})
-
-        Assert.Equal(2, xs.Schemas(ns).Count)
+        Assert.Equal(2, withAnother.Schemas(ns).Count)
     End Sub
 End Class
